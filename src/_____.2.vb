@@ -1,0 +1,457 @@
+Partial Public Class ツール本体
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Maps a character number 1 to 19 to its name. The string argument is compared against
+    ''' numbers, so "7" matches Case 7. Any other value is returned unchanged, and because the
+    ''' argument is ByRef the caller's variable is overwritten with the result too.
+    ''' </summary>
+    Function キャラテーブル(ByRef charalist As String) 'キャラ数字変換キャラリストテーブル
+
+        Select Case charalist
+            Case 1
+                charalist = "青野"
+            Case 2
+                charalist = "越後"
+            Case 3
+                charalist = "大神"
+            Case 4
+                charalist = "有田"
+            Case 5
+                charalist = "平山"
+            Case 6
+                charalist = "石田"
+            Case 7
+                charalist = "堤"
+            Case 8
+                charalist = "村山"
+            Case 9
+                charalist = "夏菜"
+            Case 10
+                charalist = "ユイ"
+            Case 11
+                charalist = "リコ"
+            Case 12
+                charalist = "白瀬"
+            Case 13
+                charalist = "委員長"
+            Case 14
+                charalist = "エリ"
+            Case 15
+                charalist = "るりか"
+            Case 16
+                charalist = "光山"
+            Case 17
+                charalist = "小野"
+            Case 18
+                charalist = "ドミオ"
+            Case 19
+                charalist = "椿"
+        End Select
+
+        Return charalist
+    End Function 'キャラテーブル
+
+    ''' <summary>
+    ''' Turns a value in [0, 1) into a mark: below 1/3 gives ×, below 5/6 gives ○, the rest ◎.
+    ''' Negative values and values of 1 or more give an empty string.
+    ''' </summary>
+    Function お気に入りテーブル(ByRef okiniirilist As Double) 'お気に入り数字変換キャラリストテーブル
+        Dim hyoukiokiniiri As String = ""
+        If okiniirilist >= 0 And okiniirilist < 1 / 3 Then hyoukiokiniiri = "×"
+        If okiniirilist >= 1 / 3 And okiniirilist < 5 / 6 Then hyoukiokiniiri = "○"
+        If okiniirilist >= 5 / 6 And okiniirilist < 1 Then hyoukiokiniiri = "◎"
+        Return hyoukiokiniiri
+    End Function 'お気に入りテーブル
+
+    ''' <summary>
+    ''' Maps 1 to 3 to a resistance name; other values come back unchanged, and the ByRef argument
+    ''' is overwritten too.
+    ''' </summary>
+    Function 耐性テーブル(ByRef taiseilist As String) '耐性変換テーブル
+        Select Case taiseilist
+            Case 1
+                taiseilist = "火耐性"
+            Case 2
+                taiseilist = "電耐性"
+            Case 3
+                taiseilist = "光耐性"
+        End Select
+        Return taiseilist
+    End Function '耐性テーブル
+
+    ''' <summary>
+    ''' The search runs on this same thread and pumps events, so a second click arrives while the
+    ''' first call is still inside the search and takes the second branch below.
+    ''' </summary>
+    Private Sub 乱数検索Button_Click(sender As Object, e As EventArgs) Handles 乱数検索Button.Click
+        If 乱数検索Button.Text = "乱数検索" Then
+            乱数検索Button.Text = "検索中止"
+            ' Lets the button repaint with its new caption before the long search starts.
+            Application.DoEvents()
+            乱数検索処理()
+        End If
+
+        ' On a normal return the search has already reset the caption to "乱数検索", so this branch
+        ' runs only for a click made during the search. Changing the caption is the stop signal
+        ' the draw loop checks on every draw.
+        If 乱数検索Button.Text = "検索中止" Then
+            乱数検索Button.Text = "乱数検索"
+            乱数検索Button.Enabled = False
+            Application.DoEvents()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Runs one search with every input locked, then unlocks them and restores the button.
+    ''' </summary>
+    Sub 乱数検索処理()
+        ' Falls back to the first entry so later index lookups never see -1.
+        If オート命名選択ComboBox.SelectedIndex = -1 Then
+            オート命名選択ComboBox.SelectedIndex = 0
+        End If
+
+        If 合成物選択ComboBox.SelectedIndex = -1 Then
+            合成物選択ComboBox.SelectedIndex = 0
+        End If
+
+        乱数列表示RadioButton.Enabled = False
+        乱数列表示検索時刻Label.Enabled = False
+        乱数列表示時Label.Enabled = False
+        乱数列表示分Label.Enabled = False
+        乱数列表示秒Label.Enabled = False
+        乱数列表示乱数範囲Label.Enabled = False
+        乱数列表示からLabel.Enabled = False
+        乱数列表示時NumericUpDown.Enabled = False
+        乱数列表示分NumericUpDown.Enabled = False
+        乱数列表示秒NumericUpDown.Enabled = False
+        乱数列表示乱数範囲下限NumericUpDown.Enabled = False
+        乱数列表示乱数範囲上限NumericUpDown.Enabled = False
+        命名順検索CheckBox.Enabled = False
+        名前1Label.Enabled = False
+        名前1ComboBox.Enabled = False
+        名前2Label.Enabled = False
+        名前2ComboBox.Enabled = False
+        名前3Label.Enabled = False
+        名前3ComboBox.Enabled = False
+        オート命名表示Label.Enabled = False
+        オート命名選択ComboBox.Enabled = False
+        詳細表示RadioButton.Enabled = False
+        詳細表示検索時刻Label.Enabled = False
+        詳細表示開始時Label.Enabled = False
+        詳細表示開始分Label.Enabled = False
+        詳細表示開始秒Label.Enabled = False
+        詳細表示終了時Label.Enabled = False
+        詳細表示終了分Label.Enabled = False
+        詳細表示終了秒Label.Enabled = False
+        詳細表示乱数消費Label.Enabled = False
+        詳細表示オフセットLabel.Enabled = False
+        詳細表示開始時NumericUpDown.Enabled = False
+        詳細表示開始分NumericUpDown.Enabled = False
+        詳細表示開始秒NumericUpDown.Enabled = False
+        詳細表示終了時NumericUpDown.Enabled = False
+        詳細表示終了分NumericUpDown.Enabled = False
+        詳細表示終了秒NumericUpDown.Enabled = False
+        詳細表示乱数消費NumericUpDown.Enabled = False
+        詳細表示オフセットNumericUpDown.Enabled = False
+        ポケ11裏用表示オプションCheckBox.Enabled = False
+        合成物Label.Enabled = False
+        合成物選択ComboBox.Enabled = False
+        合成レベルLabel.Enabled = False
+        合成レベルNumericUpDown.Enabled = False
+        設定保存Button.Enabled = False
+        設定読込Button.Enabled = False
+        リセットButton.Enabled = False
+        乱数範囲設定Tab.Enabled = False
+        ' The loop reads the range and name inputs again on every draw and pumps events, so they
+        ' stay locked until it finishes.
+        Average範囲設定Tab.Enabled = False
+
+        If 乱数列表示RadioButton.Checked = True Then
+            乱数検索処理1()
+        End If
+
+        If 詳細表示RadioButton.Checked = True Then
+            Dim 九時間56分4秒32 As Byte
+            Dim 九十八分0秒64 As Byte
+            Dim 九十六秒128 As Byte
+
+            Dim 詳細表示開始時 As UInt64
+            Dim 詳細表示開始分 As UInt64
+            Dim 詳細表示開始秒 As UInt64
+
+            Dim 十時間13分16秒32 As Byte
+            Dim 六十五分5秒128 As Byte
+            Dim 六秒256 As Byte
+
+
+            Dim 詳細表示終了時 As UInt64
+            Dim 詳細表示終了分 As UInt64
+            Dim 詳細表示終了秒 As UInt64
+
+            九時間56分4秒32 = Convert.ToByte(詳細表示開始時NumericUpDown.Value)
+            九十八分0秒64 = Convert.ToByte(詳細表示開始分NumericUpDown.Value)
+            九十六秒128 = Convert.ToByte(詳細表示開始秒NumericUpDown.Value)
+
+            十時間13分16秒32 = Convert.ToByte(詳細表示終了時NumericUpDown.Value)
+            六十五分5秒128 = Convert.ToByte(詳細表示終了分NumericUpDown.Value)
+            六秒256 = Convert.ToByte(詳細表示終了秒NumericUpDown.Value)
+
+            詳細表示開始時 = 九時間56分4秒32 * 65536
+            詳細表示開始分 = 九十八分0秒64 * 256
+            詳細表示開始秒 = 九十六秒128
+            ' A time packs into one number as hour × 65536 + minute × 256 + second, e.g. 12:34:56
+            ' gives 786432 + 8704 + 56 = 795192. Each part fits in a byte, so packed values order
+            ' the same way as the times.
+            Dim 詳細表示検索開始時刻秒換算 As UInt64 = 詳細表示開始時 + 詳細表示開始分 + 詳細表示開始秒
+
+            詳細表示終了時 = 十時間13分16秒32 * 65536
+            詳細表示終了分 = 六十五分5秒128 * 256
+            詳細表示終了秒 = 六秒256
+            Dim 詳細表示検索終了時刻秒換算 As UInt64 = 詳細表示終了時 + 詳細表示終了分 + 詳細表示終了秒
+
+            ' Equal start and end times are accepted.
+            If 詳細表示検索開始時刻秒換算 > 詳細表示検索終了時刻秒換算 Then
+                MessageBox.Show(Me, "詳細表示で乱数検索する時は、検索終了時刻を検索開始時刻以降の時刻になるように設定してください。", "時刻設定範囲エラー", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Else
+                乱数検索処理2()
+            End If
+
+        End If
+
+        乱数列表示RadioButton.Enabled = True
+        乱数列表示検索時刻Label.Enabled = True
+        乱数列表示時Label.Enabled = True
+        乱数列表示分Label.Enabled = True
+        乱数列表示秒Label.Enabled = True
+        乱数列表示乱数範囲Label.Enabled = True
+        乱数列表示からLabel.Enabled = True
+        乱数列表示時NumericUpDown.Enabled = True
+        乱数列表示分NumericUpDown.Enabled = True
+        乱数列表示秒NumericUpDown.Enabled = True
+        乱数列表示乱数範囲下限NumericUpDown.Enabled = True
+        乱数列表示乱数範囲上限NumericUpDown.Enabled = True
+        命名順検索CheckBox.Enabled = True
+        名前1Label.Enabled = True
+        名前1ComboBox.Enabled = True
+        名前2Label.Enabled = True
+        名前2ComboBox.Enabled = True
+        名前3Label.Enabled = True
+        名前3ComboBox.Enabled = True
+        オート命名表示Label.Enabled = True
+        オート命名選択ComboBox.Enabled = True
+        詳細表示RadioButton.Enabled = True
+        詳細表示検索時刻Label.Enabled = True
+        詳細表示開始時Label.Enabled = True
+        詳細表示開始分Label.Enabled = True
+        詳細表示開始秒Label.Enabled = True
+        詳細表示終了時Label.Enabled = True
+        詳細表示終了分Label.Enabled = True
+        詳細表示終了秒Label.Enabled = True
+        詳細表示乱数消費Label.Enabled = True
+        詳細表示オフセットLabel.Enabled = True
+        詳細表示開始時NumericUpDown.Enabled = True
+        詳細表示開始分NumericUpDown.Enabled = True
+        詳細表示開始秒NumericUpDown.Enabled = True
+        詳細表示終了時NumericUpDown.Enabled = True
+        詳細表示終了分NumericUpDown.Enabled = True
+        詳細表示終了秒NumericUpDown.Enabled = True
+        詳細表示乱数消費NumericUpDown.Enabled = True
+        詳細表示オフセットNumericUpDown.Enabled = True
+        ポケ11裏用表示オプションCheckBox.Enabled = True
+        合成物Label.Enabled = True
+        合成物選択ComboBox.Enabled = True
+        合成レベルLabel.Enabled = True
+        合成レベルNumericUpDown.Enabled = True
+        設定保存Button.Enabled = True
+        設定読込Button.Enabled = True
+        リセットButton.Enabled = True
+        乱数範囲設定Tab.Enabled = True
+        Average範囲設定Tab.Enabled = True
+        乱数検索Button.Text = "乱数検索"
+        乱数検索Button.Enabled = True
+    End Sub '乱数検索処理
+
+    ''' <summary>
+    ''' Lists draws for one start time: the packed start time is the initial seed, and the state
+    ''' advances one step per draw.
+    ''' </summary>
+    Sub 乱数検索処理1()
+        Dim 九時間56分4秒32 As Byte
+        Dim 九十八分0秒64 As Byte
+        Dim 九十六秒128 As Byte
+        Dim 九八乱数消費処理回数 As UInt64
+        Dim 七十四秒256過去01 As UInt64
+        Dim 初期seed As UInt64
+        Dim 乱数seed As Double
+
+        Dim 乱数seed16進数変換表示後 As String
+        Dim 初期seed16進数変換表示後 As String
+        Dim 初期seed右16衡揃補正 As Integer
+        Dim 検索結果表示文字列 As String
+
+        Dim 七十四秒256乗数 As UInt64
+        Dim 七十四秒256加数 As UInt64
+
+        Dim que As UInt64
+        Dim 直前一致値 As UInt64 = 0
+        Dim 命名順一致回数表示 As UInt64 = 0
+        Dim 検索中止 As Boolean = False
+
+        If 命名順検索CheckBox.Checked = True Then
+            Me.Text = "命名順一致" + Convert.ToString(命名順一致回数表示)
+        Else
+            Me.Text = "乱数列表示処理中です…"
+        End If
+        九十八分0秒64 = Convert.ToByte(乱数列表示分NumericUpDown.Value)
+        九十六秒128 = Convert.ToByte(乱数列表示秒NumericUpDown.Value)
+        九時間56分4秒32 = Convert.ToByte(乱数列表示時NumericUpDown.Value)
+        初期seed = 九時間56分4秒32 * 65536 + 九十八分0秒64 * 256 + 九十六秒128
+        七十四秒256過去01 = 初期seed
+        ' que holds the last draw value for the skip mark. Draw 0 never updates it, so draw 1 is
+        ' compared against this starting 1.
+        que = 1
+
+        Dim 乱数範囲上限数値表示書式 As String = ""
+        Dim 一致判定ルール As String = ""
+
+        Dim 命名順判定ルール As String = ""
+
+        七十四秒256乗数 = 6726279311198226789
+        七十四秒256加数 = 2531011
+        検索結果表示TextBox.Text = ""
+
+        検索結果表示文字列 = ""
+        乱数seed16進数変換表示後 = Hex(初期seed)
+        初期seed16進数変換表示後 = ""
+        ' Hex gives no leading zeros, so the state is padded to 16 digits and shown as two 8-digit
+        ' halves.
+        If 乱数seed16進数変換表示後 = "0" Then
+            初期seed16進数変換表示後 = "0000000000000000"
+        Else
+            初期seed右16衡揃補正 = 16 - Len(乱数seed16進数変換表示後)
+            For i = 1 To 初期seed右16衡揃補正
+                初期seed16進数変換表示後 += "0"
+            Next i
+            初期seed16進数変換表示後 += Hex(初期seed)
+        End If
+
+        検索結果表示文字列 += "◆起動時刻 " + Convert.ToString(九時間56分4秒32) + ":" + Convert.ToString(九十八分0秒64) + ":" + Convert.ToString(九十六秒128) + vbCrLf
+        検索結果表示文字列 += "◆初期seed " + Mid(初期seed16進数変換表示後, 1, 8) + " " + Mid(初期seed16進数変換表示後, 9, 16) + vbCrLf
+
+
+        ' Inclusive, so upper + 1 draws are made. Draws below the lower bound are still computed
+        ' because each state depends on the one before it; the lower bound only filters output.
+        For 九八乱数消費処理回数 = 0 To Convert.ToUInt64(乱数列表示乱数範囲上限NumericUpDown.Value) Step 1
+            Application.DoEvents()
+            If 乱数列表示乱数範囲上限NumericUpDown.Value < 10 Then
+                処理状況表示Label.Text = "検索時刻" & Convert.ToString(九時間56分4秒32) & ":" & Convert.ToString(九十八分0秒64) & ":" & Convert.ToString(九十六秒128) & " 乱数消費" & Convert.ToString(九八乱数消費処理回数) & "回"
+            Else
+                乱数範囲上限数値表示書式 = Convert.ToString(乱数列表示乱数範囲上限NumericUpDown.Value)
+                ' Progress is shown every 10^(digits − 2) draws, e.g. an upper bound of 12345 has
+                ' 5 digits and updates every 1000 draws.
+                If 九八乱数消費処理回数 Mod 10 ^ (Len(乱数範囲上限数値表示書式) - 2) = 0 Then
+                    処理状況表示Label.Text = "検索時刻" & Convert.ToString(九時間56分4秒32) & ":" & Convert.ToString(九十八分0秒64) & ":" & Convert.ToString(九十六秒128) & " 乱数消費" & Convert.ToString(九八乱数消費処理回数) & "回"
+                End If
+            End If
+            乱数seed = 七十四秒256過去01 / 18446744073709551616.0
+            If 九八乱数消費処理回数 >= 1 Then
+                ' A value equal to the previous draw is marked " ↓スキップ".
+                If que <> Int(乱数seed * 100) + 1 Then
+                    que = Int(乱数seed * 100) + 1
+                    一致判定ルール = ""
+                Else
+                    一致判定ルール = " ↓スキップ"
+                End If
+            End If
+
+            If 命名順検索CheckBox.Checked = True Then
+                命名順判定ルール = ""
+                ' Three-step match: 0 waits for name 1, 1 for name 2, 2 for name 3. A mismatch
+                ' goes back to 0 without testing the same draw as a fresh name 1. A name's number
+                ' is its SelectedIndex + 1, so an unselected box (-1) never matches.
+                If 直前一致値 = 0 Then
+                    If ((名前1ComboBox.SelectedIndex + 1) = (Int(乱数seed * 100) + 1)) Then
+                        直前一致値 = 1
+                    Else
+                        直前一致値 = 0
+                    End If
+                ElseIf 直前一致値 = 1 Then
+                    If ((名前2ComboBox.SelectedIndex + 1) = (Int(乱数seed * 100) + 1)) Then
+                        直前一致値 = 2
+                    Else
+                        直前一致値 = 0
+                    End If
+                ElseIf 直前一致値 = 2 Then
+                    If ((名前3ComboBox.SelectedIndex + 1) = (Int(乱数seed * 100) + 1)) Then
+                        命名順判定ルール = " ★命名順一致"
+                        命名順一致回数表示 = 命名順一致回数表示 + 1
+                        Me.Text = "命名順一致" + Convert.ToString(命名順一致回数表示)
+                        処理状況表示Label.Text = "検索時刻" & Convert.ToString(九時間56分4秒32) & ":" & Convert.ToString(九十八分0秒64) & ":" & Convert.ToString(九十六秒128) & " 乱数消費" & Convert.ToString(九八乱数消費処理回数) & "回"
+                        ' Lets the title and status show the new hit count while the run
+                        ' continues.
+                        Application.DoEvents()
+                        直前一致値 = 0
+                    Else
+                        直前一致値 = 0
+                    End If
+                Else
+                End If
+
+            Else
+            End If
+
+
+            乱数seed16進数変換表示後 = Hex(七十四秒256過去01)
+            初期seed16進数変換表示後 = ""
+            If 乱数seed16進数変換表示後 = "0" Then
+                初期seed16進数変換表示後 = "0000000000000000"
+            Else
+                初期seed右16衡揃補正 = 16 - Len(乱数seed16進数変換表示後)
+                For i = 1 To 初期seed右16衡揃補正
+                    初期seed16進数変換表示後 += "0"
+                Next i
+                初期seed16進数変換表示後 += Hex(七十四秒256過去01)
+            End If
+
+            If 九八乱数消費処理回数 >= 乱数列表示乱数範囲下限NumericUpDown.Value Then
+                検索結果表示文字列 &= "消費" + Convert.ToString(九八乱数消費処理回数) + " " + Mid(初期seed16進数変換表示後, 1, 8) + " " + Mid(初期seed16進数変換表示後, 9, 16) + " " + Format(乱数seed, "0.000000000000000") + " " & オート命名(Int(乱数seed * 100) + 1) & 一致判定ルール & 命名順判定ルール & vbCrLf
+            End If
+            七十四秒256過去01 = (七十四秒256過去01 * 七十四秒256乗数 + 七十四秒256加数) Mod 18446744073709551616D
+            ' Stops 100 characters short of the box's MaxLength; setting the caption reuses the
+            ' stop path below.
+            If Len(検索結果表示文字列) >= (検索結果表示TextBox.MaxLength - 100) Then
+                MessageBox.Show(Me, "検索結果に表示できる文字数を超えてしまうため、検索を終了します。", "結果表示文字数限界", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                乱数検索Button.Text = "乱数検索"
+            End If
+            If 乱数検索Button.Text = "乱数検索" Then
+                検索中止 = True
+                Exit For
+            Else
+                Application.DoEvents()
+            End If
+
+        Next
+        ' A loop that runs to the end leaves the counter one past the upper bound, so it is
+        ' stepped back to the last draw made. After Exit For it already holds that draw.
+        If Not 検索中止 Then
+            九八乱数消費処理回数 -= 1
+        End If
+
+        Application.DoEvents()
+        処理状況表示Label.Text = "検索時刻" & Convert.ToString(九時間56分4秒32) & ":" & Convert.ToString(九十八分0秒64) & ":" & Convert.ToString(九十六秒128) & " 乱数消費" & Convert.ToString(九八乱数消費処理回数) & "回"
+        検索結果表示TextBox.Text = 検索結果表示文字列
+        If 命名順検索CheckBox.Checked = False Then
+            Me.Text = "乱数列表示処理終了"
+        End If
+    End Sub '乱数検索処理1
+
+    Private Sub ツール本体_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Shows the assembly version in the title.
+        Me.Text = "パワポケ合成用乱数ツール - Ver." + My.Application.Info.Version.ToString
+    End Sub
+
+    Private Sub リセットButton_Click(sender As Object, e As EventArgs) Handles リセットButton.Click
+        リセット処理()
+    End Sub
+End Class

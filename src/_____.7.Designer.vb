@@ -1,0 +1,4 @@
+Partial Class ツール本体
+    Inherits Form
+
+End Class
