@@ -1,3 +1,5 @@
+Imports 乱数 = パワポケ合成用乱数ツール.乱数取得処理
+
 Partial Public Class ツール本体
     Inherits System.Windows.Forms.Form
 
@@ -445,6 +447,132 @@ Partial Public Class ツール本体
             Me.Text = "乱数列表示処理終了"
         End If
     End Sub '乱数検索処理1
+
+    ''' <summary>
+    ''' Searches each boot time from the start time to the end time, second by second, for the
+    ''' positions from the offset to the consumption whose draws pass every 消費 and Ave row, and
+    ''' lists each hit with the synthesis read from its draws.
+    ''' </summary>
+    Sub 乱数検索処理2()
+        Dim 検索時 As Integer = Convert.ToInt32(詳細表示開始時NumericUpDown.Value)
+        Dim 検索分 As Integer = Convert.ToInt32(詳細表示開始分NumericUpDown.Value)
+        Dim 検索秒 As Integer = Convert.ToInt32(詳細表示開始秒NumericUpDown.Value)
+        Dim 検索終了時刻秒換算 As Integer = Convert.ToInt32(詳細表示終了時NumericUpDown.Value) * 65536 + Convert.ToInt32(詳細表示終了分NumericUpDown.Value) * 256 + Convert.ToInt32(詳細表示終了秒NumericUpDown.Value)
+        Dim 乱数消費 As Integer = Convert.ToInt32(詳細表示乱数消費NumericUpDown.Value)
+        Dim オフセット As Integer = Convert.ToInt32(詳細表示オフセットNumericUpDown.Value)
+        Dim 合成レベル As Integer = Convert.ToInt32(合成レベルNumericUpDown.Value)
+        Dim 乱数列() As Double
+        Dim 検索結果表示文字列 As String = ""
+
+        ' Rows 1 to 50 are 消費1 to 消費50 and rows 51 to 62 are Ave1 to Ave12. A row covers the
+        ' draws from 条件開始 to 条件終了 counted from the position (0 is the position's own draw),
+        ' and its value is their mean. Unchecked rows set no condition and are left out.
+        Dim 条件数 As Integer = 0
+        Dim 条件状態(62) As CheckState
+        Dim 条件開始(62) As Integer
+        Dim 条件終了(62) As Integer
+        Dim 条件下限(62) As Double
+        Dim 条件上限(62) As Double
+        Dim 行 As Integer
+        For 行 = 1 To 62
+            Dim 行名 As String = If(行 <= 50, "消費" & 行, "Ave" & (行 - 50))
+            Dim 行CheckBox As CheckBox = Controls.Find(行名 & "CheckBox", True)(0)
+            If 行CheckBox.CheckState <> CheckState.Unchecked Then
+                条件状態(条件数) = 行CheckBox.CheckState
+                If 行 <= 50 Then
+                    条件開始(条件数) = 行 - 1
+                    条件終了(条件数) = 行 - 1
+                Else
+                    条件開始(条件数) = CType(Controls.Find(行名 & "消費1NumericUpDown", True)(0), NumericUpDown).Value - 1
+                    条件終了(条件数) = CType(Controls.Find(行名 & "消費2NumericUpDown", True)(0), NumericUpDown).Value - 1
+                End If
+                条件下限(条件数) = CType(Controls.Find(行名 & "下限NumericUpDown", True)(0), NumericUpDown).Value
+                条件上限(条件数) = CType(Controls.Find(行名 & "上限NumericUpDown", True)(0), NumericUpDown).Value
+                条件数 += 1
+            End If
+        Next 行
+
+        Me.Text = "詳細表示処理中です…"
+        検索結果表示TextBox.Text = ""
+
+        Do
+            Application.DoEvents()
+            If 乱数検索Button.Text = "乱数検索" Then
+                Exit Do
+            End If
+            処理状況表示Label.Text = "検索時刻" & Convert.ToString(検索時) & ":" & Convert.ToString(検索分) & ":" & Convert.ToString(検索秒)
+            ' Draw n is the value 乱数列表示 prints on its line 消費n, and a position reads up to 49
+            ' draws past itself.
+            乱数列 = 乱数.乱数列取得(検索時, 検索分, 検索秒, 乱数消費 + 49)
+
+            For 位置 = オフセット To 乱数消費
+                ' Checked passes inside 下限 <= value < 上限, Indeterminate passes outside it.
+                Dim 一致 As Boolean = True
+                For 条件 = 0 To 条件数 - 1
+                    Dim 合計 As Double = 0
+                    For 消費 = 条件開始(条件) To 条件終了(条件)
+                        合計 += 乱数列(位置 + 消費)
+                    Next
+                    Dim 値 As Double = 合計 / (条件終了(条件) - 条件開始(条件) + 1)
+                    If (値 >= 条件下限(条件) And 値 < 条件上限(条件)) <> (条件状態(条件) = CheckState.Checked) Then
+                        一致 = False
+                        Exit For
+                    End If
+                Next
+
+                If 一致 Then
+                    ' One draw per field from the position on: the fixed stat and its value,
+                    ' 合成レベル stat and value pairs, then skill, command, attribute and
+                    ' resistance, and with the 11裏 option the character and its mark.
+                    Dim 読込位置 As Integer = 位置
+                    Dim 合成結果 As String = ""
+                    For 段階 = 0 To 合成レベル
+                        Dim ステータス As String
+                        If 段階 = 0 Then
+                            ステータス = 確定ステータステーブル(Convert.ToString(Int(乱数列(読込位置) * 100)))
+                        Else
+                            ステータス = ステータステーブル(Convert.ToString(Int(乱数列(読込位置) * 100)))
+                        End If
+                        Dim ステータス値 As String = ステータス値テーブル(乱数列(読込位置 + 1).ToString("R"))
+                        If Convert.ToInt32(ステータス値) > 0 Then
+                            ステータス値 = "+" & ステータス値
+                        End If
+                        合成結果 &= " " & ステータス & ステータス値
+                        読込位置 += 2
+                    Next
+                    合成結果 &= " " & スキルテーブル(Convert.ToString(Int(乱数列(読込位置) * 21) + 1))
+                    合成結果 &= " " & コマンドテーブル(Convert.ToString(Int(乱数列(読込位置 + 1) * 11) + 1))
+                    合成結果 &= " " & 属性テーブル(Convert.ToString(Int(乱数列(読込位置 + 2) * 8) + 1))
+                    合成結果 &= " " & 耐性テーブル(Convert.ToString(Int(乱数列(読込位置 + 3) * 3) + 1))
+                    If ポケ11裏用表示オプションCheckBox.Checked = True Then
+                        合成結果 &= " " & キャラテーブル(Convert.ToString(Int(乱数列(読込位置 + 4) * 19) + 1)) & お気に入りテーブル(乱数列(読込位置 + 5))
+                    End If
+                    検索結果表示文字列 &= Convert.ToString(検索時) & ":" & Convert.ToString(検索分) & ":" & Convert.ToString(検索秒) & " 消費" & Convert.ToString(位置) & 合成結果 & vbCrLf
+                End If
+            Next
+
+            If Len(検索結果表示文字列) >= (検索結果表示TextBox.MaxLength - 100) Then
+                MessageBox.Show(Me, "検索結果に表示できる文字数を超えてしまうため、検索を終了します。", "結果表示文字数限界", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                乱数検索Button.Text = "乱数検索"
+            End If
+            If 検索時 * 65536 + 検索分 * 256 + 検索秒 >= 検索終了時刻秒換算 Then
+                Exit Do
+            End If
+            ' Seconds and minutes roll over at 60.
+            検索秒 += 1
+            If 検索秒 = 60 Then
+                検索秒 = 0
+                検索分 += 1
+                If 検索分 = 60 Then
+                    検索分 = 0
+                    検索時 += 1
+                End If
+            End If
+        Loop
+
+        検索結果表示TextBox.Text = 検索結果表示文字列
+        Me.Text = "詳細表示処理終了"
+    End Sub '乱数検索処理2
 
     Private Sub ツール本体_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Shows the assembly version in the title.
