@@ -456,8 +456,8 @@ Partial Public Class ツール本体
                 ' assigned to. A text that does not convert throws. So does a NumericUpDown value
                 ' outside the control's Minimum and Maximum, and a SelectedIndex outside the combo
                 ' box's item range. The exception leaves the method with only part of the controls
-                ' changed.
-                If エラー数値 = 0 Then  'エラーが無ければ値を代入する
+                ' changed. Nothing is assigned when any row was found corrupt.
+                If 破損数値 = 0 Then  'エラーが無ければ値を代入する
                     乱数列表示RadioButton.Checked = 乱数列表示Check
                     乱数列表示時NumericUpDown.Value = 乱数列表示時Check
                     乱数列表示分NumericUpDown.Value = 乱数列表示分Check
@@ -721,9 +721,8 @@ Partial Public Class ツール本体
                     Application.DoEvents()
                 End If
 
-                ' Set by a wrong field count or an overlong field in any row. The message is shown
-                ' after the controls have been assigned or skipped, so it can appear together with
-                ' values that were applied.
+                ' Set by a wrong field count or an overlong field in any row. The controls were
+                ' then left as they were.
                 If 破損数値 = 1 Then
                     MessageBox.Show(Me, "txtファイル内のデータが破損しているため、破損したデータは読込できませんでした。", "ファイル読込エラー",
                                     MessageBoxButtons.OK, MessageBoxIcon.Error)
