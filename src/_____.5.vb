@@ -366,7 +366,7 @@ Partial Public Class ツール本体
             ' Passing Me makes the prompt modal to this form.
             Dim 再試行 = MessageBox.Show(
                 Me,
-                乱数設定保存SaveFileDialog.FileName + "が別のプロセスで開かれているため、保存できません。" + "再試行しますか？",
+                乱数設定保存SaveFileDialog.FileName + "を保存できません。" + vbNewLine + ex.Message + vbNewLine + "再試行しますか？",
                 "ファイル保存処理エラー",
                 MessageBoxButtons.YesNo,
                 MessageBoxIcon.Error)
