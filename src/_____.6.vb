@@ -71,7 +71,7 @@ Partial Public Class ツール本体
                 '破損したデータがあった場合に破損数値を入れる(0:正常 1:異常)
                 破損数値 = 0
 
-                ' Used only as the counter of the two initialisation loops below.
+                ' The counter of the two initialisation loops below and of the restore passes.
                 Dim 作業回数 As Integer
                 ' Position of the current field within its row. It is set back to 0 at the start
                 ' of each row, so field n of a row always lands in Case n.
