@@ -1,4 +1,0 @@
-Partial Class ツール本体
-    Inherits Form
-
-End Class
