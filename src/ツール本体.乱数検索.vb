@@ -174,43 +174,11 @@ Partial Public Class ツール本体
         End If
 
         If 詳細表示RadioButton.Checked = True Then
-            Dim 九時間56分4秒32 As Byte
-            Dim 九十八分0秒64 As Byte
-            Dim 九十六秒128 As Byte
-
-            Dim 詳細表示開始時 As UInt64
-            Dim 詳細表示開始分 As UInt64
-            Dim 詳細表示開始秒 As UInt64
-
-            Dim 十時間13分16秒32 As Byte
-            Dim 六十五分5秒128 As Byte
-            Dim 六秒256 As Byte
-
-
-            Dim 詳細表示終了時 As UInt64
-            Dim 詳細表示終了分 As UInt64
-            Dim 詳細表示終了秒 As UInt64
-
-            九時間56分4秒32 = Convert.ToByte(詳細表示開始時NumericUpDown.Value)
-            九十八分0秒64 = Convert.ToByte(詳細表示開始分NumericUpDown.Value)
-            九十六秒128 = Convert.ToByte(詳細表示開始秒NumericUpDown.Value)
-
-            十時間13分16秒32 = Convert.ToByte(詳細表示終了時NumericUpDown.Value)
-            六十五分5秒128 = Convert.ToByte(詳細表示終了分NumericUpDown.Value)
-            六秒256 = Convert.ToByte(詳細表示終了秒NumericUpDown.Value)
-
-            詳細表示開始時 = 九時間56分4秒32 * 65536
-            詳細表示開始分 = 九十八分0秒64 * 256
-            詳細表示開始秒 = 九十六秒128
             ' A time packs into one number as hour × 65536 + minute × 256 + second, e.g. 12:34:56
             ' gives 786432 + 8704 + 56 = 795192. Each part fits in a byte, so packed values order
             ' the same way as the times.
-            Dim 詳細表示検索開始時刻秒換算 As UInt64 = 詳細表示開始時 + 詳細表示開始分 + 詳細表示開始秒
-
-            詳細表示終了時 = 十時間13分16秒32 * 65536
-            詳細表示終了分 = 六十五分5秒128 * 256
-            詳細表示終了秒 = 六秒256
-            Dim 詳細表示検索終了時刻秒換算 As UInt64 = 詳細表示終了時 + 詳細表示終了分 + 詳細表示終了秒
+            Dim 詳細表示検索開始時刻秒換算 As UInt64 = Convert.ToByte(詳細表示開始時NumericUpDown.Value) * 65536 + Convert.ToByte(詳細表示開始分NumericUpDown.Value) * 256 + Convert.ToByte(詳細表示開始秒NumericUpDown.Value)
+            Dim 詳細表示検索終了時刻秒換算 As UInt64 = Convert.ToByte(詳細表示終了時NumericUpDown.Value) * 65536 + Convert.ToByte(詳細表示終了分NumericUpDown.Value) * 256 + Convert.ToByte(詳細表示終了秒NumericUpDown.Value)
 
             ' Equal start and end times are accepted.
             If 詳細表示検索開始時刻秒換算 > 詳細表示検索終了時刻秒換算 Then
@@ -279,23 +247,23 @@ Partial Public Class ツール本体
     ''' advances one step per draw.
     ''' </summary>
     Sub 乱数検索処理1()
-        Dim 九時間56分4秒32 As Byte
-        Dim 九十八分0秒64 As Byte
-        Dim 九十六秒128 As Byte
-        Dim 九八乱数消費処理回数 As UInt64
-        Dim 七十四秒256過去01 As UInt64
+        Dim 検索時 As Byte
+        Dim 検索分 As Byte
+        Dim 検索秒 As Byte
+        Dim 乱数消費処理回数 As UInt64
+        Dim 乱数状態 As UInt64
         Dim 初期seed As UInt64
         Dim 乱数seed As Double
 
         Dim 乱数seed16進数変換表示後 As String
         Dim 初期seed16進数変換表示後 As String
-        Dim 初期seed右16衡揃補正 As Integer
+        Dim 初期seed16桁揃補正 As Integer
         Dim 検索結果表示文字列 As String
 
-        Dim 七十四秒256乗数 As UInt64
-        Dim 七十四秒256加数 As UInt64
+        Dim 乱数乗数 As UInt64
+        Dim 乱数加数 As UInt64
 
-        Dim que As UInt64
+        Dim 直前乱数値 As UInt64
         Dim 直前一致値 As UInt64 = 0
         Dim 命名順一致回数表示 As UInt64 = 0
         Dim 検索中止 As Boolean = False
@@ -305,22 +273,21 @@ Partial Public Class ツール本体
         Else
             Me.Text = "乱数列表示処理中です…"
         End If
-        九十八分0秒64 = Convert.ToByte(乱数列表示分NumericUpDown.Value)
-        九十六秒128 = Convert.ToByte(乱数列表示秒NumericUpDown.Value)
-        九時間56分4秒32 = Convert.ToByte(乱数列表示時NumericUpDown.Value)
-        初期seed = 九時間56分4秒32 * 65536 + 九十八分0秒64 * 256 + 九十六秒128
-        七十四秒256過去01 = 初期seed
-        ' que holds the last draw value for the skip mark. Draw 0 never updates it, so draw 1 is
-        ' compared against this starting 1.
-        que = 1
+        検索分 = Convert.ToByte(乱数列表示分NumericUpDown.Value)
+        検索秒 = Convert.ToByte(乱数列表示秒NumericUpDown.Value)
+        検索時 = Convert.ToByte(乱数列表示時NumericUpDown.Value)
+        初期seed = 検索時 * 65536 + 検索分 * 256 + 検索秒
+        乱数状態 = 初期seed
+        ' Draw 0 never updates 直前乱数値, so draw 1 is compared against this starting 1.
+        直前乱数値 = 1
 
         Dim 乱数範囲上限数値表示書式 As String = ""
         Dim 一致判定ルール As String = ""
 
         Dim 命名順判定ルール As String = ""
 
-        七十四秒256乗数 = 6726279311198226789
-        七十四秒256加数 = 2531011
+        乱数乗数 = 6726279311198226789
+        乱数加数 = 2531011
         検索結果表示TextBox.Text = ""
 
         検索結果表示文字列 = ""
@@ -331,36 +298,36 @@ Partial Public Class ツール本体
         If 乱数seed16進数変換表示後 = "0" Then
             初期seed16進数変換表示後 = "0000000000000000"
         Else
-            初期seed右16衡揃補正 = 16 - Len(乱数seed16進数変換表示後)
-            For i = 1 To 初期seed右16衡揃補正
+            初期seed16桁揃補正 = 16 - Len(乱数seed16進数変換表示後)
+            For i = 1 To 初期seed16桁揃補正
                 初期seed16進数変換表示後 += "0"
             Next i
             初期seed16進数変換表示後 += Hex(初期seed)
         End If
 
-        検索結果表示文字列 += "◆起動時刻 " + Convert.ToString(九時間56分4秒32) + ":" + Convert.ToString(九十八分0秒64) + ":" + Convert.ToString(九十六秒128) + vbCrLf
+        検索結果表示文字列 += "◆起動時刻 " + Convert.ToString(検索時) + ":" + Convert.ToString(検索分) + ":" + Convert.ToString(検索秒) + vbCrLf
         検索結果表示文字列 += "◆初期seed " + Mid(初期seed16進数変換表示後, 1, 8) + " " + Mid(初期seed16進数変換表示後, 9, 16) + vbCrLf
 
 
         ' Inclusive, so upper + 1 draws are made. Draws below the lower bound are still computed
         ' because each state depends on the one before it; the lower bound only filters output.
-        For 九八乱数消費処理回数 = 0 To Convert.ToUInt64(乱数列表示乱数範囲上限NumericUpDown.Value) Step 1
+        For 乱数消費処理回数 = 0 To Convert.ToUInt64(乱数列表示乱数範囲上限NumericUpDown.Value) Step 1
             Application.DoEvents()
             If 乱数列表示乱数範囲上限NumericUpDown.Value < 10 Then
-                処理状況表示Label.Text = "検索時刻" & Convert.ToString(九時間56分4秒32) & ":" & Convert.ToString(九十八分0秒64) & ":" & Convert.ToString(九十六秒128) & " 乱数消費" & Convert.ToString(九八乱数消費処理回数) & "回"
+                処理状況表示Label.Text = "検索時刻" & Convert.ToString(検索時) & ":" & Convert.ToString(検索分) & ":" & Convert.ToString(検索秒) & " 乱数消費" & Convert.ToString(乱数消費処理回数) & "回"
             Else
                 乱数範囲上限数値表示書式 = Convert.ToString(乱数列表示乱数範囲上限NumericUpDown.Value)
                 ' Progress is shown every 10^(digits − 2) draws, e.g. an upper bound of 12345 has
                 ' 5 digits and updates every 1000 draws.
-                If 九八乱数消費処理回数 Mod 10 ^ (Len(乱数範囲上限数値表示書式) - 2) = 0 Then
-                    処理状況表示Label.Text = "検索時刻" & Convert.ToString(九時間56分4秒32) & ":" & Convert.ToString(九十八分0秒64) & ":" & Convert.ToString(九十六秒128) & " 乱数消費" & Convert.ToString(九八乱数消費処理回数) & "回"
+                If 乱数消費処理回数 Mod 10 ^ (Len(乱数範囲上限数値表示書式) - 2) = 0 Then
+                    処理状況表示Label.Text = "検索時刻" & Convert.ToString(検索時) & ":" & Convert.ToString(検索分) & ":" & Convert.ToString(検索秒) & " 乱数消費" & Convert.ToString(乱数消費処理回数) & "回"
                 End If
             End If
-            乱数seed = 七十四秒256過去01 / 18446744073709551616.0
-            If 九八乱数消費処理回数 >= 1 Then
+            乱数seed = 乱数状態 / 18446744073709551616.0
+            If 乱数消費処理回数 >= 1 Then
                 ' A value equal to the previous draw is marked " ↓スキップ".
-                If que <> Int(乱数seed * 100) + 1 Then
-                    que = Int(乱数seed * 100) + 1
+                If 直前乱数値 <> Int(乱数seed * 100) + 1 Then
+                    直前乱数値 = Int(乱数seed * 100) + 1
                     一致判定ルール = ""
                 Else
                     一致判定ルール = " ↓スキップ"
@@ -389,7 +356,7 @@ Partial Public Class ツール本体
                         命名順判定ルール = " ★命名順一致"
                         命名順一致回数表示 = 命名順一致回数表示 + 1
                         Me.Text = "命名順一致" + Convert.ToString(命名順一致回数表示)
-                        処理状況表示Label.Text = "検索時刻" & Convert.ToString(九時間56分4秒32) & ":" & Convert.ToString(九十八分0秒64) & ":" & Convert.ToString(九十六秒128) & " 乱数消費" & Convert.ToString(九八乱数消費処理回数) & "回"
+                        処理状況表示Label.Text = "検索時刻" & Convert.ToString(検索時) & ":" & Convert.ToString(検索分) & ":" & Convert.ToString(検索秒) & " 乱数消費" & Convert.ToString(乱数消費処理回数) & "回"
                         ' Lets the title and status show the new hit count while the run
                         ' continues.
                         Application.DoEvents()
@@ -404,22 +371,22 @@ Partial Public Class ツール本体
             End If
 
 
-            乱数seed16進数変換表示後 = Hex(七十四秒256過去01)
+            乱数seed16進数変換表示後 = Hex(乱数状態)
             初期seed16進数変換表示後 = ""
             If 乱数seed16進数変換表示後 = "0" Then
                 初期seed16進数変換表示後 = "0000000000000000"
             Else
-                初期seed右16衡揃補正 = 16 - Len(乱数seed16進数変換表示後)
-                For i = 1 To 初期seed右16衡揃補正
+                初期seed16桁揃補正 = 16 - Len(乱数seed16進数変換表示後)
+                For i = 1 To 初期seed16桁揃補正
                     初期seed16進数変換表示後 += "0"
                 Next i
-                初期seed16進数変換表示後 += Hex(七十四秒256過去01)
+                初期seed16進数変換表示後 += Hex(乱数状態)
             End If
 
-            If 九八乱数消費処理回数 >= 乱数列表示乱数範囲下限NumericUpDown.Value Then
-                検索結果表示文字列 &= "消費" + Convert.ToString(九八乱数消費処理回数) + " " + Mid(初期seed16進数変換表示後, 1, 8) + " " + Mid(初期seed16進数変換表示後, 9, 16) + " " + Format(乱数seed, "0.000000000000000") + " " & オート命名(Int(乱数seed * 100) + 1) & 一致判定ルール & 命名順判定ルール & vbCrLf
+            If 乱数消費処理回数 >= 乱数列表示乱数範囲下限NumericUpDown.Value Then
+                検索結果表示文字列 &= "消費" + Convert.ToString(乱数消費処理回数) + " " + Mid(初期seed16進数変換表示後, 1, 8) + " " + Mid(初期seed16進数変換表示後, 9, 16) + " " + Format(乱数seed, "0.000000000000000") + " " & オート命名(Int(乱数seed * 100) + 1) & 一致判定ルール & 命名順判定ルール & vbCrLf
             End If
-            七十四秒256過去01 = (七十四秒256過去01 * 七十四秒256乗数 + 七十四秒256加数) Mod 18446744073709551616D
+            乱数状態 = (乱数状態 * 乱数乗数 + 乱数加数) Mod 18446744073709551616D
             ' Stops 100 characters short of the box's MaxLength; setting the caption reuses the
             ' stop path below.
             If Len(検索結果表示文字列) >= (検索結果表示TextBox.MaxLength - 100) Then
@@ -437,11 +404,11 @@ Partial Public Class ツール本体
         ' A loop that runs to the end leaves the counter one past the upper bound, so it is
         ' stepped back to the last draw made. After Exit For it already holds that draw.
         If Not 検索中止 Then
-            九八乱数消費処理回数 -= 1
+            乱数消費処理回数 -= 1
         End If
 
         Application.DoEvents()
-        処理状況表示Label.Text = "検索時刻" & Convert.ToString(九時間56分4秒32) & ":" & Convert.ToString(九十八分0秒64) & ":" & Convert.ToString(九十六秒128) & " 乱数消費" & Convert.ToString(九八乱数消費処理回数) & "回"
+        処理状況表示Label.Text = "検索時刻" & Convert.ToString(検索時) & ":" & Convert.ToString(検索分) & ":" & Convert.ToString(検索秒) & " 乱数消費" & Convert.ToString(乱数消費処理回数) & "回"
         検索結果表示TextBox.Text = 検索結果表示文字列
         If 命名順検索CheckBox.Checked = False Then
             Me.Text = "乱数列表示処理終了"
