@@ -170,7 +170,7 @@ Partial Public Class ツール本体
         Average範囲設定Tab.Enabled = False
 
         If 乱数列表示RadioButton.Checked = True Then
-            乱数検索処理1()
+            乱数列表示処理()
         End If
 
         If 詳細表示RadioButton.Checked = True Then
@@ -184,7 +184,7 @@ Partial Public Class ツール本体
             If 詳細表示検索開始時刻秒換算 > 詳細表示検索終了時刻秒換算 Then
                 MessageBox.Show(Me, "詳細表示で乱数検索する時は、検索終了時刻を検索開始時刻以降の時刻になるように設定してください。", "時刻設定範囲エラー", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Else
-                乱数検索処理2()
+                詳細表示処理()
             End If
 
         End If
@@ -246,7 +246,7 @@ Partial Public Class ツール本体
     ''' Lists draws for one start time: the packed start time is the initial seed, and the state
     ''' advances one step per draw.
     ''' </summary>
-    Sub 乱数検索処理1()
+    Sub 乱数列表示処理()
         Dim 検索時 As Byte
         Dim 検索分 As Byte
         Dim 検索秒 As Byte
@@ -413,14 +413,14 @@ Partial Public Class ツール本体
         If 命名順検索CheckBox.Checked = False Then
             Me.Text = "乱数列表示処理終了"
         End If
-    End Sub '乱数検索処理1
+    End Sub '乱数列表示処理
 
     ''' <summary>
     ''' Searches each boot time from the start time to the end time, second by second, for the
     ''' positions from the offset to the consumption whose draws pass every 消費 and Ave row, and
     ''' lists each hit with the synthesis read from its draws.
     ''' </summary>
-    Sub 乱数検索処理2()
+    Sub 詳細表示処理()
         Dim 検索時 As Integer = Convert.ToInt32(詳細表示開始時NumericUpDown.Value)
         Dim 検索分 As Integer = Convert.ToInt32(詳細表示開始分NumericUpDown.Value)
         Dim 検索秒 As Integer = Convert.ToInt32(詳細表示開始秒NumericUpDown.Value)
@@ -539,7 +539,7 @@ Partial Public Class ツール本体
 
         検索結果表示TextBox.Text = 検索結果表示文字列
         Me.Text = "詳細表示処理終了"
-    End Sub '乱数検索処理2
+    End Sub '詳細表示処理
 
     Private Sub ツール本体_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Shows the assembly version in the title.

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The generator 乱数検索処理1 steps through: the boot time packed as hour × 65536 + minute × 256 +
+''' The generator 乱数列表示処理 steps through: the boot time packed as hour × 65536 + minute × 256 +
 ''' second is the first state, each draw's value is state / 2^64, and the next state is state ×
 ''' 6726279311198226789 + 2531011, wrapping mod 2^64 (the project removes integer overflow checks).
 ''' </summary>
