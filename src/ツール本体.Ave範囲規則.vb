@@ -1,9 +1,7 @@
-Imports 乱数 = パワポケ合成用乱数ツール.乱数取得処理
-
 Partial Public Class ツール本体
     Inherits Form
 
-#Region "FromClosingイベントハンドラー"
+#Region "FormClosingイベントハンドラー"
     ''' <summary>
     ''' Runs on every close attempt and leaves e.Cancel untouched, so the close still goes ahead. It
     ''' only puts the search button back to its idle caption "乱数検索".
@@ -384,11 +382,7 @@ Partial Public Class ツール本体
     Private Sub Ave6消費範囲Label_DoubleClick(sender As Object, e As EventArgs) Handles Ave6消費範囲Label.DoubleClick
         Ave6消費1NumericUpDown.Value = 2 : Ave6消費2NumericUpDown.Value = 3
     End Sub
-    ''' <summary>
-    ''' Handles Ave7消費Label rather than a control named like the others, so renaming that label
-    ''' means updating this Handles clause.
-    ''' </summary>
-    Private Sub Ave7消費範囲Label_DoubleClick(sender As Object, e As EventArgs) Handles Ave7消費Label.DoubleClick
+    Private Sub Ave7消費範囲Label_DoubleClick(sender As Object, e As EventArgs) Handles Ave7消費範囲Label.DoubleClick
         Ave7消費1NumericUpDown.Value = 2 : Ave7消費2NumericUpDown.Value = 3
     End Sub
     Private Sub Ave8消費範囲Label_DoubleClick(sender As Object, e As EventArgs) Handles Ave8消費範囲Label.DoubleClick

@@ -298,7 +298,7 @@ Partial Class ツール本体
         Me.Ave10CheckBox = New System.Windows.Forms.CheckBox()
         Me.Ave7Label = New System.Windows.Forms.Label()
         Me.Ave7消費2NumericUpDown = New System.Windows.Forms.NumericUpDown()
-        Me.Ave7消費Label = New System.Windows.Forms.Label()
+        Me.Ave7消費範囲Label = New System.Windows.Forms.Label()
         Me.Ave7消費1NumericUpDown = New System.Windows.Forms.NumericUpDown()
         Me.Ave7下限NumericUpDown = New System.Windows.Forms.NumericUpDown()
         Me.Ave7上限NumericUpDown = New System.Windows.Forms.NumericUpDown()

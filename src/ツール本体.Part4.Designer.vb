@@ -635,15 +635,15 @@ Partial Class ツール本体
         Me.Ave7消費2NumericUpDown.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.Ave7消費2NumericUpDown.Value = New Decimal(New Integer() {3, 0, 0, 0})
         '
-        'Ave7消費Label
+        'Ave7消費範囲Label
         '
-        Me.Ave7消費Label.Location = New System.Drawing.Point(295, 6)
-        Me.Ave7消費Label.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
-        Me.Ave7消費Label.Name = "Ave7消費Label"
-        Me.Ave7消費Label.Size = New System.Drawing.Size(53, 12)
-        Me.Ave7消費Label.TabIndex = 49
-        Me.Ave7消費Label.Text = "消費範囲"
-        Me.Ave7消費Label.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.Ave7消費範囲Label.Location = New System.Drawing.Point(295, 6)
+        Me.Ave7消費範囲Label.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.Ave7消費範囲Label.Name = "Ave7消費範囲Label"
+        Me.Ave7消費範囲Label.Size = New System.Drawing.Size(53, 12)
+        Me.Ave7消費範囲Label.TabIndex = 49
+        Me.Ave7消費範囲Label.Text = "消費範囲"
+        Me.Ave7消費範囲Label.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
         'Ave7消費1NumericUpDown
         '

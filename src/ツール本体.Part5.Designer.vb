@@ -326,7 +326,7 @@ Partial Class ツール本体
         Me.Average範囲設定Tab.Controls.Add(Me.Ave9上限NumericUpDown)
         Me.Average範囲設定Tab.Controls.Add(Me.Ave7消費2NumericUpDown)
         Me.Average範囲設定Tab.Controls.Add(Me.Ave12消費範囲Label)
-        Me.Average範囲設定Tab.Controls.Add(Me.Ave7消費Label)
+        Me.Average範囲設定Tab.Controls.Add(Me.Ave7消費範囲Label)
         Me.Average範囲設定Tab.Controls.Add(Me.Ave9下限NumericUpDown)
         Me.Average範囲設定Tab.Controls.Add(Me.Ave7消費1NumericUpDown)
         Me.Average範囲設定Tab.Controls.Add(Me.Ave12消費1NumericUpDown)

@@ -14,9 +14,6 @@ Partial Public Class ツール本体
         End Try
     End Sub
 
-    'Windows フォーム デザイナーで必要です。
-
-
     ''' <summary>
     ''' All three lists get the same items in the same order, so an index means the same name in
     ''' each list.

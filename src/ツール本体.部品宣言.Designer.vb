@@ -234,7 +234,7 @@ Partial Class ツール本体
     Friend WithEvents Ave10CheckBox As CheckBox
     Friend WithEvents Ave7Label As Label
     Friend WithEvents Ave7消費2NumericUpDown As NumericUpDown
-    Friend WithEvents Ave7消費Label As Label
+    Friend WithEvents Ave7消費範囲Label As Label
     Friend WithEvents Ave7消費1NumericUpDown As NumericUpDown
     Friend WithEvents Ave7下限NumericUpDown As NumericUpDown
     Friend WithEvents Ave7上限NumericUpDown As NumericUpDown
