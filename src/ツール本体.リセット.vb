@@ -308,8 +308,8 @@ Partial Public Class ツール本体
         ' the control shows fewer than four decimal places, the raised upper limit can display the
         ' same as the lower. If lower + 0.0001 exceeds the upper control's Maximum, the assignment
         ' throws.
-        If Convert.ToDouble(消費50下限NumericUpDown.Value) >= Convert.ToDouble(消費50上限NumericUpDown.Value) - 0.0001 Then
-            消費50上限NumericUpDown.Value = Convert.ToDouble(消費50下限NumericUpDown.Value) + 0.0001
+        If 消費50下限NumericUpDown.Value >= 消費50上限NumericUpDown.Value - 0.0001 Then
+            消費50上限NumericUpDown.Value = 消費50下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
@@ -318,188 +318,188 @@ Partial Public Class ツール本体
     ''' to the 0.0001 margin or to the comparison has to be made in every one of these handlers.
     ''' </summary>
     Private Sub 消費49下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費49下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費49下限NumericUpDown.Value) >= Convert.ToDouble(消費49上限NumericUpDown.Value) - 0.0001 Then
-            消費49上限NumericUpDown.Value = Convert.ToDouble(消費49下限NumericUpDown.Value) + 0.0001
+        If 消費49下限NumericUpDown.Value >= 消費49上限NumericUpDown.Value - 0.0001 Then
+            消費49上限NumericUpDown.Value = 消費49下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費48下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費48下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費48下限NumericUpDown.Value) >= Convert.ToDouble(消費48上限NumericUpDown.Value) - 0.0001 Then
-            消費48上限NumericUpDown.Value = Convert.ToDouble(消費48下限NumericUpDown.Value) + 0.0001
+        If 消費48下限NumericUpDown.Value >= 消費48上限NumericUpDown.Value - 0.0001 Then
+            消費48上限NumericUpDown.Value = 消費48下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費47下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費47下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費47下限NumericUpDown.Value) >= Convert.ToDouble(消費47上限NumericUpDown.Value) - 0.0001 Then
-            消費47上限NumericUpDown.Value = Convert.ToDouble(消費47下限NumericUpDown.Value) + 0.0001
+        If 消費47下限NumericUpDown.Value >= 消費47上限NumericUpDown.Value - 0.0001 Then
+            消費47上限NumericUpDown.Value = 消費47下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費46下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費46下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費46下限NumericUpDown.Value) >= Convert.ToDouble(消費46上限NumericUpDown.Value) - 0.0001 Then
-            消費46上限NumericUpDown.Value = Convert.ToDouble(消費46下限NumericUpDown.Value) + 0.0001
+        If 消費46下限NumericUpDown.Value >= 消費46上限NumericUpDown.Value - 0.0001 Then
+            消費46上限NumericUpDown.Value = 消費46下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費45下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費45下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費45下限NumericUpDown.Value) >= Convert.ToDouble(消費45上限NumericUpDown.Value) - 0.0001 Then
-            消費45上限NumericUpDown.Value = Convert.ToDouble(消費45下限NumericUpDown.Value) + 0.0001
+        If 消費45下限NumericUpDown.Value >= 消費45上限NumericUpDown.Value - 0.0001 Then
+            消費45上限NumericUpDown.Value = 消費45下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費44下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費44下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費44下限NumericUpDown.Value) >= Convert.ToDouble(消費44上限NumericUpDown.Value) - 0.0001 Then
-            消費44上限NumericUpDown.Value = Convert.ToDouble(消費44下限NumericUpDown.Value) + 0.0001
+        If 消費44下限NumericUpDown.Value >= 消費44上限NumericUpDown.Value - 0.0001 Then
+            消費44上限NumericUpDown.Value = 消費44下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費43下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費43下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費43下限NumericUpDown.Value) >= Convert.ToDouble(消費43上限NumericUpDown.Value) - 0.0001 Then
-            消費43上限NumericUpDown.Value = Convert.ToDouble(消費43下限NumericUpDown.Value) + 0.0001
+        If 消費43下限NumericUpDown.Value >= 消費43上限NumericUpDown.Value - 0.0001 Then
+            消費43上限NumericUpDown.Value = 消費43下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費42下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費42下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費42下限NumericUpDown.Value) >= Convert.ToDouble(消費42上限NumericUpDown.Value) - 0.0001 Then
-            消費42上限NumericUpDown.Value = Convert.ToDouble(消費42下限NumericUpDown.Value) + 0.0001
+        If 消費42下限NumericUpDown.Value >= 消費42上限NumericUpDown.Value - 0.0001 Then
+            消費42上限NumericUpDown.Value = 消費42下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費41下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費41下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費41下限NumericUpDown.Value) >= Convert.ToDouble(消費41上限NumericUpDown.Value) - 0.0001 Then
-            消費41上限NumericUpDown.Value = Convert.ToDouble(消費41下限NumericUpDown.Value) + 0.0001
+        If 消費41下限NumericUpDown.Value >= 消費41上限NumericUpDown.Value - 0.0001 Then
+            消費41上限NumericUpDown.Value = 消費41下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費40下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費40下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費40下限NumericUpDown.Value) >= Convert.ToDouble(消費40上限NumericUpDown.Value) - 0.0001 Then
-            消費40上限NumericUpDown.Value = Convert.ToDouble(消費40下限NumericUpDown.Value) + 0.0001
+        If 消費40下限NumericUpDown.Value >= 消費40上限NumericUpDown.Value - 0.0001 Then
+            消費40上限NumericUpDown.Value = 消費40下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費39下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費39下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費39下限NumericUpDown.Value) >= Convert.ToDouble(消費39上限NumericUpDown.Value) - 0.0001 Then
-            消費39上限NumericUpDown.Value = Convert.ToDouble(消費39下限NumericUpDown.Value) + 0.0001
+        If 消費39下限NumericUpDown.Value >= 消費39上限NumericUpDown.Value - 0.0001 Then
+            消費39上限NumericUpDown.Value = 消費39下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費38下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費38下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費38下限NumericUpDown.Value) >= Convert.ToDouble(消費38上限NumericUpDown.Value) - 0.0001 Then
-            消費38上限NumericUpDown.Value = Convert.ToDouble(消費38下限NumericUpDown.Value) + 0.0001
+        If 消費38下限NumericUpDown.Value >= 消費38上限NumericUpDown.Value - 0.0001 Then
+            消費38上限NumericUpDown.Value = 消費38下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費37下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費37下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費37下限NumericUpDown.Value) >= Convert.ToDouble(消費37上限NumericUpDown.Value) - 0.0001 Then
-            消費37上限NumericUpDown.Value = Convert.ToDouble(消費37下限NumericUpDown.Value) + 0.0001
+        If 消費37下限NumericUpDown.Value >= 消費37上限NumericUpDown.Value - 0.0001 Then
+            消費37上限NumericUpDown.Value = 消費37下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費36下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費36下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費36下限NumericUpDown.Value) >= Convert.ToDouble(消費36上限NumericUpDown.Value) - 0.0001 Then
-            消費36上限NumericUpDown.Value = Convert.ToDouble(消費36下限NumericUpDown.Value) + 0.0001
+        If 消費36下限NumericUpDown.Value >= 消費36上限NumericUpDown.Value - 0.0001 Then
+            消費36上限NumericUpDown.Value = 消費36下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費35下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費35下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費35下限NumericUpDown.Value) >= Convert.ToDouble(消費35上限NumericUpDown.Value) - 0.0001 Then
-            消費35上限NumericUpDown.Value = Convert.ToDouble(消費35下限NumericUpDown.Value) + 0.0001
+        If 消費35下限NumericUpDown.Value >= 消費35上限NumericUpDown.Value - 0.0001 Then
+            消費35上限NumericUpDown.Value = 消費35下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費34下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費34下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費34下限NumericUpDown.Value) >= Convert.ToDouble(消費34上限NumericUpDown.Value) - 0.0001 Then
-            消費34上限NumericUpDown.Value = Convert.ToDouble(消費34下限NumericUpDown.Value) + 0.0001
+        If 消費34下限NumericUpDown.Value >= 消費34上限NumericUpDown.Value - 0.0001 Then
+            消費34上限NumericUpDown.Value = 消費34下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費33下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費33下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費33下限NumericUpDown.Value) >= Convert.ToDouble(消費33上限NumericUpDown.Value) - 0.0001 Then
-            消費33上限NumericUpDown.Value = Convert.ToDouble(消費33下限NumericUpDown.Value) + 0.0001
+        If 消費33下限NumericUpDown.Value >= 消費33上限NumericUpDown.Value - 0.0001 Then
+            消費33上限NumericUpDown.Value = 消費33下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費32下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費32下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費32下限NumericUpDown.Value) >= Convert.ToDouble(消費32上限NumericUpDown.Value) - 0.0001 Then
-            消費32上限NumericUpDown.Value = Convert.ToDouble(消費32下限NumericUpDown.Value) + 0.0001
+        If 消費32下限NumericUpDown.Value >= 消費32上限NumericUpDown.Value - 0.0001 Then
+            消費32上限NumericUpDown.Value = 消費32下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費31下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費31下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費31下限NumericUpDown.Value) >= Convert.ToDouble(消費31上限NumericUpDown.Value) - 0.0001 Then
-            消費31上限NumericUpDown.Value = Convert.ToDouble(消費31下限NumericUpDown.Value) + 0.0001
+        If 消費31下限NumericUpDown.Value >= 消費31上限NumericUpDown.Value - 0.0001 Then
+            消費31上限NumericUpDown.Value = 消費31下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費30下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費30下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費30下限NumericUpDown.Value) >= Convert.ToDouble(消費30上限NumericUpDown.Value) - 0.0001 Then
-            消費30上限NumericUpDown.Value = Convert.ToDouble(消費30下限NumericUpDown.Value) + 0.0001
+        If 消費30下限NumericUpDown.Value >= 消費30上限NumericUpDown.Value - 0.0001 Then
+            消費30上限NumericUpDown.Value = 消費30下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費29下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費29下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費29下限NumericUpDown.Value) >= Convert.ToDouble(消費29上限NumericUpDown.Value) - 0.0001 Then
-            消費29上限NumericUpDown.Value = Convert.ToDouble(消費29下限NumericUpDown.Value) + 0.0001
+        If 消費29下限NumericUpDown.Value >= 消費29上限NumericUpDown.Value - 0.0001 Then
+            消費29上限NumericUpDown.Value = 消費29下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費28下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費28下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費28下限NumericUpDown.Value) >= Convert.ToDouble(消費28上限NumericUpDown.Value) - 0.0001 Then
-            消費28上限NumericUpDown.Value = Convert.ToDouble(消費28下限NumericUpDown.Value) + 0.0001
+        If 消費28下限NumericUpDown.Value >= 消費28上限NumericUpDown.Value - 0.0001 Then
+            消費28上限NumericUpDown.Value = 消費28下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費27下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費27下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費27下限NumericUpDown.Value) >= Convert.ToDouble(消費27上限NumericUpDown.Value) - 0.0001 Then
-            消費27上限NumericUpDown.Value = Convert.ToDouble(消費27下限NumericUpDown.Value) + 0.0001
+        If 消費27下限NumericUpDown.Value >= 消費27上限NumericUpDown.Value - 0.0001 Then
+            消費27上限NumericUpDown.Value = 消費27下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費26下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費26下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費26下限NumericUpDown.Value) >= Convert.ToDouble(消費26上限NumericUpDown.Value) - 0.0001 Then
-            消費26上限NumericUpDown.Value = Convert.ToDouble(消費26下限NumericUpDown.Value) + 0.0001
+        If 消費26下限NumericUpDown.Value >= 消費26上限NumericUpDown.Value - 0.0001 Then
+            消費26上限NumericUpDown.Value = 消費26下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費25下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費25下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費25下限NumericUpDown.Value) >= Convert.ToDouble(消費25上限NumericUpDown.Value) - 0.0001 Then
-            消費25上限NumericUpDown.Value = Convert.ToDouble(消費25下限NumericUpDown.Value) + 0.0001
+        If 消費25下限NumericUpDown.Value >= 消費25上限NumericUpDown.Value - 0.0001 Then
+            消費25上限NumericUpDown.Value = 消費25下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費24下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費24下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費24下限NumericUpDown.Value) >= Convert.ToDouble(消費24上限NumericUpDown.Value) - 0.0001 Then
-            消費24上限NumericUpDown.Value = Convert.ToDouble(消費24下限NumericUpDown.Value) + 0.0001
+        If 消費24下限NumericUpDown.Value >= 消費24上限NumericUpDown.Value - 0.0001 Then
+            消費24上限NumericUpDown.Value = 消費24下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費23下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費23下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費23下限NumericUpDown.Value) >= Convert.ToDouble(消費23上限NumericUpDown.Value) - 0.0001 Then
-            消費23上限NumericUpDown.Value = Convert.ToDouble(消費23下限NumericUpDown.Value) + 0.0001
+        If 消費23下限NumericUpDown.Value >= 消費23上限NumericUpDown.Value - 0.0001 Then
+            消費23上限NumericUpDown.Value = 消費23下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費22下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費22下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費22下限NumericUpDown.Value) >= Convert.ToDouble(消費22上限NumericUpDown.Value) - 0.0001 Then
-            消費22上限NumericUpDown.Value = Convert.ToDouble(消費22下限NumericUpDown.Value) + 0.0001
+        If 消費22下限NumericUpDown.Value >= 消費22上限NumericUpDown.Value - 0.0001 Then
+            消費22上限NumericUpDown.Value = 消費22下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費21下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費21下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費21下限NumericUpDown.Value) >= Convert.ToDouble(消費21上限NumericUpDown.Value) - 0.0001 Then
-            消費21上限NumericUpDown.Value = Convert.ToDouble(消費21下限NumericUpDown.Value) + 0.0001
+        If 消費21下限NumericUpDown.Value >= 消費21上限NumericUpDown.Value - 0.0001 Then
+            消費21上限NumericUpDown.Value = 消費21下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費20下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費20下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費20下限NumericUpDown.Value) >= Convert.ToDouble(消費20上限NumericUpDown.Value) - 0.0001 Then
-            消費20上限NumericUpDown.Value = Convert.ToDouble(消費20下限NumericUpDown.Value) + 0.0001
+        If 消費20下限NumericUpDown.Value >= 消費20上限NumericUpDown.Value - 0.0001 Then
+            消費20上限NumericUpDown.Value = 消費20下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 
     Private Sub 消費19下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 消費19下限NumericUpDown.ValueChanged
-        If Convert.ToDouble(消費19下限NumericUpDown.Value) >= Convert.ToDouble(消費19上限NumericUpDown.Value) - 0.0001 Then
-            消費19上限NumericUpDown.Value = Convert.ToDouble(消費19下限NumericUpDown.Value) + 0.0001
+        If 消費19下限NumericUpDown.Value >= 消費19上限NumericUpDown.Value - 0.0001 Then
+            消費19上限NumericUpDown.Value = 消費19下限NumericUpDown.Value + 0.0001
         End If
     End Sub
 End Class
