@@ -255,9 +255,9 @@ Partial Public Class ツール本体
         Dim 初期seed As UInt64
         Dim 乱数seed As Double
 
-        Dim 乱数seed16進数変換表示後 As String
-        Dim 初期seed16進数変換表示後 As String
-        Dim 初期seed16桁揃補正 As Integer
+        Dim 乱数状態16進数 As String
+        Dim 乱数状態16桁表示 As String
+        Dim 乱数状態16桁揃補正 As Integer
         Dim 検索結果表示文字列 As String
 
         Dim 乱数乗数 As UInt64
@@ -282,31 +282,31 @@ Partial Public Class ツール本体
         直前乱数値 = 1
 
         Dim 乱数範囲上限数値表示書式 As String = ""
-        Dim 一致判定ルール As String = ""
+        Dim スキップ表示 As String = ""
 
-        Dim 命名順判定ルール As String = ""
+        Dim 命名順一致表示 As String = ""
 
         乱数乗数 = 6726279311198226789
         乱数加数 = 2531011
         検索結果表示TextBox.Text = ""
 
         検索結果表示文字列 = ""
-        乱数seed16進数変換表示後 = Hex(初期seed)
-        初期seed16進数変換表示後 = ""
+        乱数状態16進数 = Hex(初期seed)
+        乱数状態16桁表示 = ""
         ' Hex gives no leading zeros, so the state is padded to 16 digits and shown as two 8-digit
         ' halves.
-        If 乱数seed16進数変換表示後 = "0" Then
-            初期seed16進数変換表示後 = "0000000000000000"
+        If 乱数状態16進数 = "0" Then
+            乱数状態16桁表示 = "0000000000000000"
         Else
-            初期seed16桁揃補正 = 16 - Len(乱数seed16進数変換表示後)
-            For i = 1 To 初期seed16桁揃補正
-                初期seed16進数変換表示後 += "0"
+            乱数状態16桁揃補正 = 16 - Len(乱数状態16進数)
+            For i = 1 To 乱数状態16桁揃補正
+                乱数状態16桁表示 += "0"
             Next i
-            初期seed16進数変換表示後 += Hex(初期seed)
+            乱数状態16桁表示 += Hex(初期seed)
         End If
 
         検索結果表示文字列 += "◆起動時刻 " + Convert.ToString(検索時) + ":" + Convert.ToString(検索分) + ":" + Convert.ToString(検索秒) + vbCrLf
-        検索結果表示文字列 += "◆初期seed " + Mid(初期seed16進数変換表示後, 1, 8) + " " + Mid(初期seed16進数変換表示後, 9, 16) + vbCrLf
+        検索結果表示文字列 += "◆初期seed " + Mid(乱数状態16桁表示, 1, 8) + " " + Mid(乱数状態16桁表示, 9, 16) + vbCrLf
 
 
         ' Inclusive, so upper + 1 draws are made. Draws below the lower bound are still computed
@@ -328,14 +328,14 @@ Partial Public Class ツール本体
                 ' A value equal to the previous draw is marked " ↓スキップ".
                 If 直前乱数値 <> Int(乱数seed * 100) + 1 Then
                     直前乱数値 = Int(乱数seed * 100) + 1
-                    一致判定ルール = ""
+                    スキップ表示 = ""
                 Else
-                    一致判定ルール = " ↓スキップ"
+                    スキップ表示 = " ↓スキップ"
                 End If
             End If
 
             If 命名順検索CheckBox.Checked = True Then
-                命名順判定ルール = ""
+                命名順一致表示 = ""
                 ' Three-step match: 0 waits for name 1, 1 for name 2, 2 for name 3. A mismatch
                 ' goes back to 0 without testing the same draw as a fresh name 1. A name's number
                 ' is its SelectedIndex + 1, so an unselected box (-1) never matches.
@@ -353,7 +353,7 @@ Partial Public Class ツール本体
                     End If
                 ElseIf 直前一致値 = 2 Then
                     If ((名前3ComboBox.SelectedIndex + 1) = (Int(乱数seed * 100) + 1)) Then
-                        命名順判定ルール = " ★命名順一致"
+                        命名順一致表示 = " ★命名順一致"
                         命名順一致回数表示 = 命名順一致回数表示 + 1
                         Me.Text = "命名順一致" + Convert.ToString(命名順一致回数表示)
                         処理状況表示Label.Text = "検索時刻" & Convert.ToString(検索時) & ":" & Convert.ToString(検索分) & ":" & Convert.ToString(検索秒) & " 乱数消費" & Convert.ToString(乱数消費処理回数) & "回"
@@ -371,20 +371,20 @@ Partial Public Class ツール本体
             End If
 
 
-            乱数seed16進数変換表示後 = Hex(乱数状態)
-            初期seed16進数変換表示後 = ""
-            If 乱数seed16進数変換表示後 = "0" Then
-                初期seed16進数変換表示後 = "0000000000000000"
+            乱数状態16進数 = Hex(乱数状態)
+            乱数状態16桁表示 = ""
+            If 乱数状態16進数 = "0" Then
+                乱数状態16桁表示 = "0000000000000000"
             Else
-                初期seed16桁揃補正 = 16 - Len(乱数seed16進数変換表示後)
-                For i = 1 To 初期seed16桁揃補正
-                    初期seed16進数変換表示後 += "0"
+                乱数状態16桁揃補正 = 16 - Len(乱数状態16進数)
+                For i = 1 To 乱数状態16桁揃補正
+                    乱数状態16桁表示 += "0"
                 Next i
-                初期seed16進数変換表示後 += Hex(乱数状態)
+                乱数状態16桁表示 += Hex(乱数状態)
             End If
 
             If 乱数消費処理回数 >= 乱数列表示乱数範囲下限NumericUpDown.Value Then
-                検索結果表示文字列 &= "消費" + Convert.ToString(乱数消費処理回数) + " " + Mid(初期seed16進数変換表示後, 1, 8) + " " + Mid(初期seed16進数変換表示後, 9, 16) + " " + Format(乱数seed, "0.000000000000000") + " " & オート命名(Int(乱数seed * 100) + 1) & 一致判定ルール & 命名順判定ルール & vbCrLf
+                検索結果表示文字列 &= "消費" + Convert.ToString(乱数消費処理回数) + " " + Mid(乱数状態16桁表示, 1, 8) + " " + Mid(乱数状態16桁表示, 9, 16) + " " + Format(乱数seed, "0.000000000000000") + " " & オート命名(Int(乱数seed * 100) + 1) & スキップ表示 & 命名順一致表示 & vbCrLf
             End If
             乱数状態 = (乱数状態 * 乱数乗数 + 乱数加数) Mod 18446744073709551616D
             ' Stops 100 characters short of the box's MaxLength; setting the caption reuses the
