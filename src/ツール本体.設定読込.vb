@@ -40,8 +40,6 @@ Partial Public Class ツール本体
         Dim 合成レベルCheck As String
 
         Dim 破損数値 As Integer
-        ' Assigning Nothing to an Integer gives 0, so this flag starts out as "no error".
-        Dim エラー数値 As Integer = Nothing
 
         ' When the file does not exist, only the message at the end is shown and no control is
         ' changed.
@@ -139,9 +137,6 @@ Partial Public Class ツール本体
                         If csvFields.Length = 11 Then
                             'FieldsTxtにcsvFieldsの値を入れる
                             For Each FieldsTxt In csvFields
-                                'エラーが発生した場合にエラー数値を入れる(0:正常 1:異常)
-                                エラー数値 = 0
-
                                 ' The case number is the column index, so the order of the Case
                                 ' branches fixes the column order of the row.
                                 Select Case 読込段階
@@ -183,7 +178,6 @@ Partial Public Class ツール本体
                             'エラーチェック
                             If Len(乱数列表示Check) > 5 Then
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             ' Only the length of the text is checked here, not its value or
                             ' format. For example, "59" passes the two-character limit and "100"
@@ -191,45 +185,35 @@ Partial Public Class ツール本体
                             ' the control assignments further down.
                             If Len(乱数列表示時Check) > 2 Then
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(乱数列表示分Check) > 2 Then
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(乱数列表示秒Check) > 2 Then
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(乱数列表示下限Check) > 7 Then
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(乱数列表示上限Check) > 7 Then
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             ' A longer text in any of these fields sets both flags. Text at or
                             ' below the limit is stored as it is.
                             If Len(命名順検索Check) > 5 Then
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(名前1Check) > 3 Then
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(名前2Check) > 3 Then
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(名前3Check) > 3 Then
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(オート命名選択Check) > 1 Then
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
 
                         Else
@@ -242,9 +226,6 @@ Partial Public Class ツール本体
                     If 作業段階数 = 2 Then  '2行目の読込
                         If csvFields.Length = 12 Then
                             For Each FieldsTxt In csvFields
-                                'エラーが発生した場合にエラー数値を入れる(0:正常 1:異常)
-                                エラー数値 = 0
-
                                 ' Field order of row 2: the detail flag, the start hour, minute
                                 ' and second, the end hour, minute and second, consumption,
                                 ' offset, the Poke 11 option, the synthesis item and the synthesis
@@ -291,55 +272,43 @@ Partial Public Class ツール本体
                             'エラーチェック
                             If Len(詳細表示Check) > 5 Then
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             ' The start and end time parts, like the row 1 time parts, allow at
                             ' most two characters each.
                             If Len(詳細表示開始時Check) > 2 Then   '詳細表示開始時
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(詳細表示開始分Check) > 2 Then   '詳細表示開始分
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(詳細表示開始秒Check) > 2 Then   '詳細表示開始秒
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(詳細表示終了時Check) > 2 Then   '詳細表示終了時
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(詳細表示終了分Check) > 2 Then   '詳細表示終了分
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(詳細表示終了秒Check) > 2 Then   '詳細表示終了秒
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             ' Consumption and offset allow up to 7 characters, the same as the
                             ' range bounds in row 1.
                             If Len(乱数消費Check) > 7 Then  '乱数消費
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(乱数オフセットCheck) > 7 Then  '乱数オフセット
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(ポケ11での裏表示オプションCheck) > 5 Then  'ポケ11での裏表示オプション
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(合成物選択Check) > 3 Then   '合成物選択
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(合成レベルCheck) > 2 Then   '合成レベル
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
 
                         Else
@@ -355,9 +324,6 @@ Partial Public Class ツール本体
                         ' only the corruption flag.
                         If csvFields.Length = 3 Then
                             For Each FieldsTxt In csvFields
-                                'エラーが発生した場合にエラー数値を入れる(0:正常 1:異常)
-                                エラー数値 = 0
-
                                 Select Case 読込段階
                                     Case 0
                                         消費Check(作業段階数 - 2) = FieldsTxt
@@ -373,17 +339,14 @@ Partial Public Class ツール本体
                             'エラーチェック
                             If Len(消費Check(作業段階数 - 2)) > 1 Then
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             ' The bounds of a single filter allow 6 characters, one fewer than the
                             ' range bounds in row 1.
                             If Len(消費下限Check(作業段階数 - 2)) > 6 Then '下限
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(消費上限Check(作業段階数 - 2)) > 6 Then '上限
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                         Else
                             破損数値 = 1
@@ -397,9 +360,6 @@ Partial Public Class ツール本体
                         ' consumption values, the lower bound and the upper bound.
                         If csvFields.Length = 5 Then
                             For Each FieldsTxt In csvFields
-                                'エラーが発生した場合にエラー数値を入れる(0:正常 1:異常)
-                                エラー数値 = 0
-
                                 Select Case 読込段階
                                     Case 0
                                         消費AveCheck(作業段階数 - 52) = FieldsTxt
@@ -421,25 +381,20 @@ Partial Public Class ツール本体
                             'エラーチェック
                             If Len(消費AveCheck(作業段階数 - 52)) > 1 Then
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             ' The two consumption values of an average filter allow 2 characters
                             ' each, and its bounds allow 6 characters each.
                             If Len(消費Ave1Check(作業段階数 - 52)) > 2 Then  '消費Ave1
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(消費Ave2Check(作業段階数 - 52)) > 2 Then  '消費Ave2
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(消費Ave下限(作業段階数 - 52)) > 6 Then  '消費Ave下限
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                             If Len(消費Ave上限(作業段階数 - 52)) > 6 Then  '消費Ave上限
                                 破損数値 = 1
-                                エラー数値 = 1
                             End If
                         Else
                             破損数値 = 1
